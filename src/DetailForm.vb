@@ -1,0 +1,6 @@
+''' <summary>
+''' Sealed form whose designer half declares only its components container.
+''' </summary>
+Public NotInheritable Class DetailForm
+
+End Class
