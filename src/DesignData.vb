@@ -2,14 +2,9 @@
 ''' Pure data with no behaviour: two module-level option arrays, a serializable input record, a
 ''' serializable results record of numeric fields, and two integer-backed enums. A DesignInput
 ''' reaches its DesignResults through the Results field, so serializing an input also writes its
-''' results. Being in a Module, every member is reachable anywhere in the project without qualifying
-''' the module name.
+''' results.
 ''' </summary>
 Public Module DesignData
-    ''' <summary>
-    ''' Module members are shared, so there is one global copy of each array, and each stays Nothing
-    ''' until some code assigns it.
-    ''' </summary>
     Public ProfileOptions() As String
     Public ConnectionOptions() As String
 
@@ -32,10 +27,6 @@ Public Module DesignData
         Public Irinf As Integer
         Public lecaClass As String
         Public profileName As String
-        ''' <summary>
-        ''' This array and the others in the class have no declared size and stay Nothing until
-        ''' assigned.
-        ''' </summary>
         Public customP As Double()
         Public alleggerito As Boolean
 #End Region
@@ -78,10 +69,6 @@ Public Module DesignData
         Public Vsle, NeutralAxisDepth, NeutralAxisDepthT0 As Double
         Public hutileV As Double
         Public CompressedWidth, nOmog As Double
-        ''' <summary>
-        ''' In VB a name without its own As clause takes the next one, so every name on this line is
-        ''' Double.
-        ''' </summary>
         Public Btrav As Double, DesignLoadResistance, CharacteristicResistance As Double, ReductionFactor1, ReductionFactor2 As Double, gmConn As Double
         Public EffectiveWidth, Jomog, Aomog, Aomogt0, AclsOmog, AclsOmog0 As Double
         Public ConcreteInertiaT, ConcreteInertia, SteelInertiaT, ConcreteInertiaT0, ConcreteInertiaAtZero, SteelInertiaT0, ConcreteDepth, ConcreteDepthT0 As Double
@@ -90,10 +77,6 @@ Public Module DesignData
         Public ElasticMomentConcrete, ElasticMomentSteel, ElasticMomentResistance As Double
         Public DesignMomentEd, sigmaSup, sigmaInf As Double
         Public ConcreteForceT, ElasticConcreteForce, ThermalConcreteForce, ConcreteForce, n_connElTh, n_connTh As Double
-        ''' <summary>
-        ''' Unlike n_connElTh and n_connTh, which are Double, these counts are Integer, and
-        ''' n_connVAR is an Integer array.
-        ''' </summary>
         Public n_connEl, n_conn, n_connTOT As Integer, n_connVAR As Integer()
         Public s_conn As Double, s_connVAR As Double()
         Public AsTrasv, ShearAreaA, ReteEquiv6, ReteEquiv8, AsStaffe, StaffeEquiv6, StaffeEquiv8 As Double

@@ -1,5 +1,5 @@
 ' Declares the form's state fields, which every partial part of the class can use; this part holds
-' no logic. Class-level Dim means Private.
+' no logic.
 Imports ZedGraph
 Imports OoModel
 
@@ -8,15 +8,9 @@ Partial Public Class SteelSectionForm
     Dim _modelOut As modelOut
     Dim _loaded As Boolean
     Dim _tables As Dictionary(Of String, DataTable)
-    ''' <summary>
-    ''' Unlike the other fields, this one is Public, so code outside the form can read and set it.
-    ''' </summary>
     Public _hasChanges As Boolean
     Dim _plotMaxX As Double
     Dim _plotMaxY As Double
-    ''' <summary>
-    ''' Until assigned, Double fields hold 0, Booleans False, and object references Nothing.
-    ''' </summary>
     Private _calcValue1 As Double
     Private _calcValue2 As Double
     Private _calcValue3 As Double
